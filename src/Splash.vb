@@ -1,0 +1,2 @@
+Public Class Splash
+End Class
