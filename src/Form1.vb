@@ -230,8 +230,8 @@ Public Class Form1
 
         'Seek for key in the extracted title from name + title
         Try
-            k = System.IO.File.ReadAllText(p.Substring(0, p.LastIndexOf("\") + 1) + title + ".ekf")
-            Keypath = p.Substring(0, p.LastIndexOf("\") + 1) + title + ".ekf"
+            k = System.IO.File.ReadAllText(p.Substring(0, p.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) + title + ".ekf")
+            Keypath = p.Substring(0, p.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) + title + ".ekf"
             GoTo 1
         Catch
         End Try
