@@ -374,6 +374,7 @@ Public Class Form1
     Private Sub fd_Apply(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fd.Apply
         txt.Font = fd.Font
         txt.ForeColor = fd.Color
+        settings(True)
     End Sub
 
     Private Sub CopyAllTextToClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyAllTextToClipboardToolStripMenuItem.Click
@@ -442,6 +443,7 @@ Public Class Form1
     End Sub
 
     Private Sub TipsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TipsToolStripMenuItem.Click
+        Tip.Hide()
         Tip.ShowDialog()
     End Sub
 End Class
