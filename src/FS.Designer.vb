@@ -43,7 +43,6 @@ Partial Class FS
         Me.Name = "FS"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
-        Me.Location = New System.Drawing.Point(0, 0)
         Me.Text = "Fullscreen"
         Me.TopMost = True
         Me.ResumeLayout(False)
