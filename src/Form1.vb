@@ -114,6 +114,7 @@ Public Class Form1
                     Progress.Refresh()
                 End If
             Loop Until elm = l
+            Progress.Hide() ' Mono refuses Close while a modal dialog (Save, a file dialog) is open
             Progress.Close()
         End If
         Return result
@@ -152,6 +153,7 @@ Public Class Form1
                     Progress.Refresh()
                 End If
             Loop Until elm = l
+            Progress.Hide() ' Mono refuses Close while a modal dialog (Save, a file dialog) is open
             Progress.Close()
         End If
         Return result
