@@ -34,7 +34,7 @@ Partial Class Help
         Me.txt.TabIndex = 0
         Me.txt.Text = "Creating a key: File > Create Encryption File. Type a substitute character under " & _
             "each character, or click Create Random Encryption Key, give the key a name and c" & _
-            "lick Save. Every character must be used once.  The key is saved as an .ekf file" & _
+            "lick Save. Every character must be used once. The key is saved as an .ekf file" & _
             "." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Saving a text: File > Save or Save As. Choose where to save the encrypted text (.etf) and the key file to encrypt it with." & _
             Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
