@@ -32,12 +32,12 @@ Friend Module Program
     End Function
 
     ''' <summary>
-    ''' A key written by New_Key under the given name, with its characters in reverse order.
+    ''' A key written by New_Key under the given name: each character stands for the one before it.
     ''' </summary>
     Function MakeKey(ByVal file As String, ByVal title As String) As String
         EncTXT.My.Forms.New_Key = Nothing
         EncTXT.My.Forms.New_Key.Title.Text = title
-        EncTXT.My.Forms.New_Key.txt2.Text = StrReverse(Alphabet)
+        EncTXT.My.Forms.New_Key.txt2.Text = Alphabet.Substring(1) & Alphabet(0)
         Assert.True(EncTXT.My.Forms.New_Key.WriteFile(file))
         Return file
     End Function
@@ -45,7 +45,8 @@ End Module
 
 ''' <summary>
 ''' Answers each modal window (message boxes, dialogs) that opens while it lives: a WinForms timer on the
-''' test's thread hands the window to the reply, whose result closes it. Keeps each message box's text.
+''' test's thread hands the window to the reply, whose result closes it. Keeps each message box's text,
+''' and the title of any other window.
 ''' </summary>
 Friend NotInheritable Class Replies
     Implements IDisposable
@@ -67,7 +68,7 @@ Friend NotInheritable Class Replies
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso answered.Add(f) Then
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                If text IsNot Nothing Then Texts.Add(CStr(text.GetValue(f)))
+                Texts.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
                 f.DialogResult = reply(f)
             End If
         Next

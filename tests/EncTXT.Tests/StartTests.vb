@@ -45,7 +45,7 @@ Public Class StartTests
                                      End Function)
             form = Start(Path.Combine(dir, "k.ekf"))
         End Using
-        Assert.Equal("shown|1.0|" & StrReverse(Alphabet), seen)
+        Assert.Equal("shown|1.0|" & Alphabet.Substring(1) & Alphabet(0), seen)
         Assert.False(form.Visible)
     End Sub
 

@@ -13,7 +13,9 @@ Public Class TextTests
         form.txt.Text = text
         Assert.True(form.Save(Path.Combine(dir, "letter.etf"), Path.Combine(dir, "mine.ekf")))
         form.txt.Text = ""
-        Assert.True(form.TryOpen(Path.Combine(dir, "letter.etf")))
+        Using answers As New Replies(DialogResult.Cancel)
+            Assert.True(form.TryOpen(Path.Combine(dir, "letter.etf")))
+        End Using
         Assert.Equal(text, form.txt.Text)
     End Sub
 
@@ -26,7 +28,7 @@ Public Class TextTests
         form.Path = Path.Combine(dir, "t.etf")
         form.Keypath = Path.Combine(dir, "k.ekf")
         form.SaveToolStripMenuItem.PerformClick()
-        Assert.Equal(key.Substring(0, key.IndexOf("²")) & "²ß@½~", File.ReadAllText(form.Path))
+        Assert.Equal(key.Substring(0, key.IndexOf("²")) & "²bcd~", File.ReadAllText(form.Path))
     End Sub
 
     <Fact>
@@ -39,7 +41,9 @@ Public Class TextTests
         form.txt.Text = ""
         form.Keypath = ""
         form.ofd.FileName = Path.Combine(dir, "letter.etf")
-        Invoke(form.ofd, "OnFileOk", New CancelEventArgs())
+        Using answers As New Replies(DialogResult.Cancel)
+            Invoke(form.ofd, "OnFileOk", New CancelEventArgs())
+        End Using
         Assert.Equal("note", form.txt.Text)
         Assert.Equal(Path.Combine(dir, "letter.ekf"), form.Keypath)
     End Sub
@@ -73,6 +77,7 @@ Public Class TextTests
         File.Delete(Path.Combine(dir, "t.ekf"))
         Using answers As New Replies(DialogResult.Cancel)
             Assert.False(form.TryOpen(text))
+            Assert.Equal({"Open a Key File"}, answers.Texts)
             Assert.Equal("k", form.okd.FileName)
         End Using
     End Sub
