@@ -10,14 +10,10 @@ Public Class KeyTests
         Dim dir = Folder()
         Dim form = Start()
         EncTXT.My.Forms.New_Key = Nothing
-        Dim opened As Form = Nothing
-        Using answers As New Replies(Function(f)
-                                         opened = f
-                                         Return DialogResult.Cancel
-                                     End Function)
+        Using answers As New Replies(DialogResult.Cancel)
             form.NewEncryptionFileToolStripMenuItem.PerformClick()
+            Assert.Equal({"Create New Encryption Key"}, answers.Texts)
         End Using
-        Assert.IsType(Of New_Key)(opened)
         Dim dialog = EncTXT.My.Forms.New_Key
         dialog.Show()
         Using answers As New Replies(DialogResult.Yes)

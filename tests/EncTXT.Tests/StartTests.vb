@@ -75,14 +75,10 @@ Public Class StartTests
     Public Sub SettingsOkStoresTheChoicesAndCancelLeavesThem()
         EncTXT.My.Settings.viewtip = True
         EncTXT.My.Settings.viewsplash = True
-        Dim opened As Form = Nothing
-        Using answers As New Replies(Function(f)
-                                         opened = f
-                                         Return DialogResult.Cancel
-                                     End Function)
+        Using answers As New Replies(DialogResult.Cancel)
             Start().SettingsToolStripMenuItem.PerformClick()
+            Assert.Equal({"Settings"}, answers.Texts)
         End Using
-        Assert.IsType(Of SettingsForm)(opened)
         For Each ok In {False, True}
             EncTXT.My.Forms.SettingsForm = Nothing
             Dim settings = EncTXT.My.Forms.SettingsForm

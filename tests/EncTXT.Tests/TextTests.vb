@@ -86,14 +86,10 @@ Public Class TextTests
     Public Sub SaveDialogSavesThroughForm1AndStaysOpenOnABadKey()
         Dim dir = Folder()
         Dim form = Start()
-        Dim opened As Form = Nothing
-        Using answers As New Replies(Function(f)
-                                         opened = f
-                                         Return DialogResult.Cancel
-                                     End Function)
+        Using answers As New Replies(DialogResult.Cancel)
             form.SaveAsToolStripMenuItem.PerformClick()
+            Assert.Equal({"Save Encrypted Text And Key As..."}, answers.Texts)
         End Using
-        Assert.IsType(Of Save)(opened)
         form.txt.Text = "plain"
         EncTXT.My.Forms.Save = Nothing
         EncTXT.My.Forms.Save.Show()
