@@ -320,7 +320,9 @@ Public Class Form1
             Select Case MsgBox("The text is not saved. Do you want to save it?", MsgBoxStyle.YesNoCancel, "Open File")
                 Case MsgBoxResult.No
                 Case MsgBoxResult.Yes
-                    Save(Path, Keypath)
+                    If Save(Path, Keypath) = False Then
+                        Exit Sub
+                    End If
                 Case Else
                     Exit Sub
             End Select

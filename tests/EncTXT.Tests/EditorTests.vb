@@ -25,6 +25,10 @@ Public Class EditorTests
             form.ExitToolStripMenuItem.PerformClick()
             Assert.Equal({"The text is not saved. Do you want to save it?", "The text is not saved. Do you want to save it?"}, answers.Texts)
         End Using
+        Using answers As New Replies(Function(f) If(f.Text = "Open File", DialogResult.Yes, DialogResult.Cancel))
+            form.OpenToolStripMenuItem.PerformClick()
+            Assert.Equal({"The text is not saved. Do you want to save it?", "Save Encrypted Text As"}, answers.Texts)
+        End Using
         Assert.True(form.Visible)
         form.Path = Path.Combine(dir, "t.etf")
         form.Keypath = MakeKey(Path.Combine(dir, "k.ekf"), "k")
