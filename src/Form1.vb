@@ -305,14 +305,14 @@ Public Class Form1
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         If Change = True Then
             If MsgBox("The text is not saved. Do you want to save it?", MsgBoxStyle.YesNo, "New File") = MsgBoxResult.No Then
-                Path = ""
-                Keypath = ""
-                txt.Text = ""
-                Change = False
-            Else
-                sfd.ShowDialog()
+            ElseIf Save(Path, Keypath) = False Then
+                Exit Sub
             End If
         End If
+        Path = ""
+        Keypath = ""
+        txt.Text = ""
+        Change = False
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click

@@ -3,7 +3,8 @@
 ''' </summary>
 Public Class EditorTests
     <Fact>
-    Public Sub NewAsksAboutUnsavedTextAndNoClearsIt()
+    Public Sub NewAsksAboutUnsavedTextAndClearsItAfterNoOrASave()
+        Dim dir = Folder()
         Dim form = Start()
         form.txt.Text = "draft"
         form.Path = "a.etf"
@@ -13,6 +14,22 @@ Public Class EditorTests
             Assert.Equal({"The text is not saved. Do you want to save it?"}, answers.Texts)
         End Using
         Assert.Equal("", form.txt.Text & form.Path & form.Keypath)
+        form.txt.Text = "saved"
+        Assert.True(form.Save(Path.Combine(dir, "t.etf"), MakeKey(Path.Combine(dir, "k.ekf"), "k")))
+        Using answers As New Replies(DialogResult.Cancel)
+            form.NewToolStripMenuItem.PerformClick()
+            Assert.Empty(answers.Texts)
+        End Using
+        Assert.Equal("", form.txt.Text & form.Path)
+        form.txt.Text = "kept"
+        form.Path = Path.Combine(dir, "t.etf")
+        form.Keypath = Path.Combine(dir, "k.ekf")
+        Using answers As New Replies(DialogResult.Yes)
+            form.NewToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal("", form.txt.Text & form.Path & form.Keypath)
+        Assert.True(form.TryOpen(Path.Combine(dir, "t.etf")))
+        Assert.Equal("kept", form.txt.Text)
     End Sub
 
     <Fact>
