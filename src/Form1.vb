@@ -161,11 +161,8 @@ Public Class Form1
 
     Function Save(ByVal spath As String, ByVal kpath As String) As Boolean
         If spath = "" Then
-            If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                spath = sfd.FileName
-            Else
-                Return False
-            End If
+            ' sfd_FileOk saves the text under the chosen name, and sets Path when it succeeds
+            Return sfd.ShowDialog = Windows.Forms.DialogResult.OK AndAlso Path = sfd.FileName
         End If
         If kpath = "" Then
             If okd.ShowDialog = Windows.Forms.DialogResult.OK Then
