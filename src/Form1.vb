@@ -38,11 +38,15 @@ Public Class Form1
             If arg.EndsWith(".etf") Then
                 TryOpen(arg)
             ElseIf arg.EndsWith(".ekf") Then
-                Dim val As String = System.IO.File.ReadAllText(arg)
-                ViewKey.t.Text = val.Substring(val.IndexOf("¹") + 1, val.IndexOf("²") - val.IndexOf("¹") - 1)
-                ViewKey.v.Text = val.Substring(1, 3)
-                ViewKey.c.Text = val.Substring(val.IndexOf("³") + 1)
-                ViewKey.ShowDialog()
+                Try
+                    Dim val As String = System.IO.File.ReadAllText(arg)
+                    ViewKey.t.Text = val.Substring(val.IndexOf("¹") + 1, val.IndexOf("²") - val.IndexOf("¹") - 1)
+                    ViewKey.v.Text = val.Substring(1, 3)
+                    ViewKey.c.Text = val.Substring(val.IndexOf("³") + 1)
+                    ViewKey.ShowDialog()
+                Catch
+                    MsgBox("Error reading encryption key file", MsgBoxStyle.Critical, "Error")
+                End Try
                 Application.Exit()
             Else
                 MsgBox("Unsupported file extension.", MsgBoxStyle.Critical, "Error")
