@@ -265,7 +265,7 @@ Partial Class Form1
         '
         'okd2
         '
-        Me.okd2.DefaultExt = "efk"
+        Me.okd2.DefaultExt = "ekf"
         Me.okd2.Filter = "Encrypted Key File|*.ekf"
         '
         'fd
