@@ -92,11 +92,10 @@ Public Class Form1
 
     Function Enc(ByVal s As String, ByVal key As String)
 
-        Dim [continue] As Short = 20
+        Dim since_refresh As Short = 20
 
         Dim array_s As Array = s.ToCharArray
         Dim elm As Int64 = 0
-        Dim ss As String = constant_str
         Dim l As Int64 = array_s.Length
         Dim result As String = ""
 
@@ -106,14 +105,14 @@ Public Class Form1
             Progress.Text = " Encryption Progress"
             Do
                 Try
-                    result += key.Chars(ss.IndexOf(array_s(elm)))
+                    result += key.Chars(constant_str.IndexOf(array_s(elm)))
                 Catch
                     result += array_s.GetValue(elm)
                 End Try
                 elm += 1
-                [continue] += 1
-                If [continue] = 23 Then
-                    [continue] = 0
+                since_refresh += 1
+                If since_refresh = 23 Then
+                    since_refresh = 0
                     Progress.perf((elm * 100) / l, elm + 1)
                     Progress.Refresh()
                 End If
@@ -126,7 +125,7 @@ Public Class Form1
 
     Function Dec(ByVal s As String, ByVal key As String)
 
-        Dim [continue] As Short = 20
+        Dim since_refresh As Short = 20
         Try
             s = s.Substring(s.IndexOf("²") + 1)
         Catch
@@ -134,8 +133,6 @@ Public Class Form1
         End Try
         Dim array_s As Array = s.ToCharArray
         Dim elm As Int64 = 0
-        Dim keystr As String = key
-        Dim ss As String = constant_str
         Dim l As Int64 = array_s.Length
         Dim result As String = ""
 
@@ -145,14 +142,14 @@ Public Class Form1
             Progress.Text = " Decryption Progress"
             Do
                 Try
-                    result += ss.Chars(keystr.IndexOf(array_s(elm)))
+                    result += constant_str.Chars(key.IndexOf(array_s(elm)))
                 Catch
                     result += array_s.GetValue(elm)
                 End Try
                 elm += 1
-                [continue] += 1
-                If [continue] = 23 Then
-                    [continue] = 0
+                since_refresh += 1
+                If since_refresh = 23 Then
+                    since_refresh = 0
                     Progress.perf((elm * 100) / l, elm + 1)
                     Progress.Refresh()
                 End If
