@@ -191,20 +191,20 @@ Public Class Form1
 
     Function GetTextString(ByVal s As String) As String
 
-        Dim Gettextsrting As String = ""
+        Dim result As String = ""
 
-        Dim title_start As Integer = s.IndexOf("²") - 1
+        Dim title_end As Integer = s.IndexOf("²") - 1
         Dim constant_start As Integer = s.IndexOf("³") + 1
         Dim constant As String = s.Substring(constant_start)
 
 
-        Gettextsrting += s.Substring(0, title_start + 1)
-        Gettextsrting += "²"
+        result += s.Substring(0, title_end + 1)
+        result += "²"
 
 
-        Gettextsrting += Enc(txt.Text, constant)
+        result += Enc(txt.Text, constant)
 
-        Return Gettextsrting
+        Return result
     End Function
 
     Function TryOpen(p As String)
