@@ -232,7 +232,7 @@ Public Class Form1
         Try
             k = System.IO.File.ReadAllText(p.Substring(0, p.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) + title + ".ekf")
             Keypath = p.Substring(0, p.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) + title + ".ekf"
-            GoTo 1
+            GoTo KeyFound
         Catch
         End Try
 
@@ -240,14 +240,14 @@ Public Class Form1
         Try
             k = System.IO.File.ReadAllText(p.Substring(0, p.Length - 4) + ".ekf")
             Keypath = p.Substring(0, p.Length - 4) + ".ekf"
-            GoTo 1
+            GoTo KeyFound
         Catch
         End Try
 
 
         'Seek for key by selecting the file
         okd.FileName = title
-2:
+AskForKey:
         Try
             If okd.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                 Return False
@@ -264,7 +264,7 @@ Public Class Form1
             MsgBox("Error reading encryption key file", MsgBoxStyle.Critical, "Error")
             Return False
         End Try
-1:
+KeyFound:
         k_title = ""
         Try
             k_title = k.Substring(k.IndexOf("¹") + 1, k.IndexOf("²") - k.IndexOf("¹") - 1)
@@ -280,7 +280,7 @@ Public Class Form1
             Return False
         ElseIf k_title <> title Then
             If MsgBox("The text is encrypted with the key titled '" + title + "'. The selected key has a different title. Do you want to try opening another key file?", MsgBoxStyle.YesNo, "Error") = MsgBoxResult.Yes Then
-                GoTo 2
+                GoTo AskForKey
             Else
                 Return False
             End If
