@@ -84,7 +84,7 @@ Public Class Form1
         Try
             ogkey = System.IO.File.ReadAllText(p)
         Catch
-            MsgBox("Error Opening Key file: " & Chr(13) + Chr(10) & p, MsgBoxStyle.Critical, "Error")
+            MsgBox("Error Opening Key file: " & vbCrLf & p, MsgBoxStyle.Critical, "Error")
             Return ""
         End Try
         Return ogkey
@@ -287,7 +287,7 @@ KeyFound:
         End If
 
         If ver < ver1 Or ver < ver2 Or ver1 <> ver2 Then
-            MsgBox("Unable to process encrypted text: Version Mismatch." & Chr(13) + Chr(10) & "Text File's Version: " + ver1.ToString + Chr(13) + Chr(10) & "Key File's Version: " + ver2.ToString, MsgBoxStyle.Critical, "Error")
+            MsgBox("Unable to process encrypted text: Version Mismatch." & vbCrLf & "Text File's Version: " + ver1.ToString + vbCrLf & "Key File's Version: " + ver2.ToString, MsgBoxStyle.Critical, "Error")
             Return False
         End If
 
