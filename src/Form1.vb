@@ -101,7 +101,7 @@ Public Class Form1
 
         If array_s.LongLength <> 0 Then
             Progress.Show()
-            Progress.first(l)
+            Progress.SetTotal(l)
             Progress.Text = " Encryption Progress"
             Do
                 Try
@@ -113,7 +113,7 @@ Public Class Form1
                 since_refresh += 1
                 If since_refresh = 23 Then
                     since_refresh = 0
-                    Progress.perf((elm * 100) / l, elm + 1)
+                    Progress.SetProgress((elm * 100) / l, elm + 1)
                     Progress.Refresh()
                 End If
             Loop Until elm = l
@@ -138,7 +138,7 @@ Public Class Form1
 
         If array_s.LongLength <> 0 Then
             Progress.Show()
-            Progress.first(l)
+            Progress.SetTotal(l)
             Progress.Text = " Decryption Progress"
             Do
                 Try
@@ -150,7 +150,7 @@ Public Class Form1
                 since_refresh += 1
                 If since_refresh = 23 Then
                     since_refresh = 0
-                    Progress.perf((elm * 100) / l, elm + 1)
+                    Progress.SetProgress((elm * 100) / l, elm + 1)
                     Progress.Refresh()
                 End If
             Loop Until elm = l
