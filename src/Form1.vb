@@ -59,8 +59,8 @@ Public Class Form1
         Me.Text = Me.Text + " - " + VERSION
     End Sub
 
-    Function settings(ByVal s As Boolean)
-        If s = False Then
+    Function settings(ByVal store As Boolean)
+        If store = False Then
             txt.Font = My.Settings.font
             txt.ForeColor = My.Settings.color
             fd.Font = txt.Font
