@@ -1,23 +1,23 @@
 Public Class New_Key
     Public Function Randomkey() As String
-        Dim tmp As String = ""
+        Dim key As String = ""
         Dim chararr As Array = txt1.Text.ToCharArray
-        Dim tr As New System.Security.Cryptography.RNGCryptoServiceProvider
-        Dim temp As Char
+        Dim rng As New System.Security.Cryptography.RNGCryptoServiceProvider
+        Dim c As Char
         Do
-            temp = chararr.GetValue(SecureIndex(tr, 102))
-            If Not tmp.Contains(temp) Then
-                tmp += temp
-                If tmp.Length = txt2.Text.Length OrElse tmp.Length = chararr.Length Then
+            c = chararr.GetValue(SecureIndex(rng, 102))
+            If Not key.Contains(c) Then
+                key += c
+                If key.Length = txt2.Text.Length OrElse key.Length = chararr.Length Then
                     Exit Do
                 End If
             End If
         Loop
-        tr.Dispose()
+        rng.Dispose()
         Button2.Text = "Create Random Encryption Key"
         Me.Cursor = Cursors.Default
         Me.Enabled = True
-        Return tmp
+        Return key
     End Function
     Private Function SecureIndex(ByVal rng As System.Security.Cryptography.RandomNumberGenerator, ByVal max As Integer) As Integer
         Dim buf(0) As Byte
@@ -36,10 +36,10 @@ Public Class New_Key
         Do
             Dim c As Char = txt2.Text.Substring(counter, 1)
             pos = txt2.Text.IndexOf(c)
-            Dim tmp As String
+            Dim rest As String
             Try
-                tmp = txt2.Text.Substring(pos + 1)
-                If tmp.Contains(c) Then
+                rest = txt2.Text.Substring(pos + 1)
+                If rest.Contains(c) Then
                     MsgBox("The encryption key has a duplicate character. All characters must be unique. Duplicated character: '" & c.ToString & "'", MsgBoxStyle.Critical, "Duplicated Character")
                     txt2.Select(txt2.Text.LastIndexOf(c), 1)
                     txt2.Focus()
