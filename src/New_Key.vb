@@ -5,7 +5,7 @@ Public Class New_Key
         Dim rng As New System.Security.Cryptography.RNGCryptoServiceProvider
         Dim c As Char
         Do
-            c = chararr.GetValue(SecureIndex(rng, 102))
+            c = chararr.GetValue(SecureIndex(rng, chararr.Length))
             If Not key.Contains(c) Then
                 key += c
                 If key.Length = txt2.Text.Length OrElse key.Length = chararr.Length Then
@@ -27,7 +27,7 @@ Public Class New_Key
         Return buf(0) Mod max
     End Function
     Public Function TrySave()
-        If txt2.Text.Length < 102 Then
+        If txt2.Text.Length < txt1.Text.Length Then
             MsgBox("The encryption key is too short. Must be exactly the same length with the text box above it.", MsgBoxStyle.Critical, "Encryption Key Too Short")
             Return 1
         End If
