@@ -302,8 +302,7 @@ KeyFound:
 
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         If Change = True Then
-            If MsgBox("The text is not saved. Do you want to save it?", MsgBoxStyle.YesNo, "New File") = MsgBoxResult.No Then
-            ElseIf Save(Path, Keypath) = False Then
+            If MsgBox("The text is not saved. Do you want to save it?", MsgBoxStyle.YesNo, "New File") <> MsgBoxResult.No AndAlso Save(Path, Keypath) = False Then
                 Exit Sub
             End If
         End If
